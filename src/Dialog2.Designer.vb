@@ -32,11 +32,11 @@ Partial Class Dialog2
         Me.Label1.Location = New System.Drawing.Point(12, 9)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "The conversion is finished." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Files that were not found are listed in c:\CommentaryLog.txt."
+        Me.Label1.Text = "The conversion is finished." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Files that were not found are listed in" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "CommentaryLog.txt in your Documents folder."
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(273, 55)
+        Me.OK_Button.Location = New System.Drawing.Point(273, 65)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(75, 23)
         Me.OK_Button.TabIndex = 1
@@ -48,7 +48,7 @@ Partial Class Dialog2
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(360, 90)
+        Me.ClientSize = New System.Drawing.Size(360, 100)
         Me.Controls.Add(Me.OK_Button)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog

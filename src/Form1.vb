@@ -178,6 +178,7 @@ Public Class Form1
             TextBox_Code_v.Text = "S_"
             Label7.Text = "(Spanish) Commentary File Number"
         End If
+        R1.Close()
 
 
     End Sub
@@ -227,12 +228,14 @@ Public Class Form1
         Do While R1.Peek() > -1
             ListBox_Data.Items.Add(R1.ReadLine())
         Loop
+        R1.Close()
 
         R1 = New System.IO.StreamReader("Resource\Dat_2012\E.cfg")
         ListBox_Codes_E.Items.Clear()
         Do While R1.Peek() > -1
             ListBox_Codes_E.Items.Add(R1.ReadLine())
         Loop
+        R1.Close()
 
         ' The string "0" converts to index 0, the first item (Brazilian) in both combo boxes.
         ComboBox_Conv_From.SelectedIndex = "0"
@@ -445,6 +448,7 @@ Public Class Form1
                     ListBox_ConvertP11toP12_Pes2011.Items.Add(R1.ReadLine())
                 Loop
             End If
+            R1.Close()
 
             ' The target list uses the same index order, read from Dat_2012.
             If (ComboBox_Conv_To.SelectedIndex = "0") Then
@@ -531,6 +535,7 @@ Public Class Form1
                     ListBox_ConvertP11toP12_Pes2012.Items.Add(R1.ReadLine())
                 Loop
             End If
+            R1.Close()
 
             ' Convert only becomes usable once both lists have been loaded.
             Button8.Enabled = True
@@ -625,7 +630,7 @@ Public Class Form1
             End If
             ' Logged by the 2011 file number, since the source file is the one that was absent.
             If Not (CBool(DoesFileExist)) Then
-                MyFileName = "c:\CommentaryLog.txt"
+                MyFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\CommentaryLog.txt"
                 MyTXTWriter = My.Computer.FileSystem.OpenTextFileWriter(MyFileName, True)
                 MyNewLine = "Unnamed_" & ListBox_ConvertP11toP12_Pes2011.SelectedIndex + 1 & " Didn`t Found In Input Folder"
                 MyTXTWriter.WriteLine(MyNewLine)
@@ -638,7 +643,7 @@ Public Class Form1
         If (index = -1) Then
 
 
-            MyFileName = "c:\CommentaryLog.txt"
+            MyFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\CommentaryLog.txt"
             MyTXTWriter = My.Computer.FileSystem.OpenTextFileWriter(MyFileName, True)
             MyNewLine = "Unnamed_" & ListBox_ConvertP11toP12_Pes2011.SelectedIndex + 1 & " Didn`t Found In PES 2012"
             MyTXTWriter.WriteLine(MyNewLine)
@@ -654,7 +659,7 @@ Public Class Form1
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' The log is opened in append mode and closed straight after, so entries from every run
         ' pile up in one file. The per-row handler can then reopen it for each row.
-        MyFileName = "c:\CommentaryLog.txt"
+        MyFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\CommentaryLog.txt"
         MyTXTWriter = My.Computer.FileSystem.OpenTextFileWriter(MyFileName, True)
         ' This header line separates runs in the log. Time fields are not zero-padded, so 09:04:07
         ' is written as 9:4:7.

@@ -28,8 +28,8 @@ Public Class ConvertTests
         For Each number In {1, 2, 3, 4, 6}
             File.WriteAllText(Path.Combine(input, "Unnamed_" & number & ".adx"), "2011 #" & number)
         Next
-        Dim log As String = Path.Combine(Environment.CurrentDirectory, "c:", "CommentaryLog.txt")
-        File.Delete(log)
+        Dim log As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "CommentaryLog.txt")
+        Dim earlier As Integer = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
 
         Using form = Ui.Start()
             form.TabControl1.SelectedIndex = 2
@@ -46,7 +46,7 @@ Public Class ConvertTests
         ' French 2011: foul whistle offside goal corner save; Germany 2012: offside crowd goal corner foul save.
         Dim copied = Directory.GetFiles(output).OrderBy(Function(name) name).Select(Function(name) Path.GetFileName(name) & "=" & File.ReadAllText(name))
         Assert.Equal({"Unnamed_1.adx=2011 #3", "Unnamed_3.adx=2011 #4", "Unnamed_5.adx=2011 #1", "Unnamed_6.adx=2011 #6"}, copied)
-        Dim lines As String() = File.ReadAllLines(log)
+        Dim lines As String() = File.ReadAllLines(log).Skip(earlier).ToArray()
         Assert.StartsWith("From PES2011 French (dt00_f) To PES2012 Germany (dt00_g) " & Today.Year & "-" & Today.Month & "-" & Today.Day & "--", lines(0))
         Assert.Equal({"Unnamed_2 Didn`t Found In PES 2012", "Unnamed_5 Didn`t Found In Input Folder"}, lines.Skip(1))
     End Sub
