@@ -27,11 +27,11 @@ Partial Class Form1
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.TextBox_CoedWithlang = New System.Windows.Forms.TextBox()
+        Me.TextBox_CodeWithLang = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.TextBox_Numer_D = New System.Windows.Forms.TextBox()
+        Me.TextBox_Number_D = New System.Windows.Forms.TextBox()
         Me.TextBox_Number_E = New System.Windows.Forms.TextBox()
         Me.TextBox_Data = New System.Windows.Forms.TextBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
@@ -83,7 +83,7 @@ Partial Class Form1
         Me.ListBox_Codes_E = New System.Windows.Forms.ListBox()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.TextBox_Code_v = New System.Windows.Forms.TextBox()
+        Me.TextBox_Lang_Code = New System.Windows.Forms.TextBox()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.TabControl1.SuspendLayout()
@@ -125,11 +125,11 @@ Partial Class Form1
         'GroupBox10
         '
         Me.GroupBox10.Controls.Add(Me.Label1)
-        Me.GroupBox10.Controls.Add(Me.TextBox_CoedWithlang)
+        Me.GroupBox10.Controls.Add(Me.TextBox_CodeWithLang)
         Me.GroupBox10.Controls.Add(Me.Label6)
         Me.GroupBox10.Controls.Add(Me.Label7)
         Me.GroupBox10.Controls.Add(Me.Label8)
-        Me.GroupBox10.Controls.Add(Me.TextBox_Numer_D)
+        Me.GroupBox10.Controls.Add(Me.TextBox_Number_D)
         Me.GroupBox10.Controls.Add(Me.TextBox_Number_E)
         Me.GroupBox10.Controls.Add(Me.TextBox_Data)
         Me.GroupBox10.Location = New System.Drawing.Point(3, 6)
@@ -148,13 +148,13 @@ Partial Class Form1
         Me.Label1.TabIndex = 10
         Me.Label1.Text = "Konami Code With Lang Code"
         '
-        'TextBox_CoedWithlang
+        'TextBox_CodeWithLang
         '
-        Me.TextBox_CoedWithlang.Location = New System.Drawing.Point(4, 195)
-        Me.TextBox_CoedWithlang.Name = "TextBox_CoedWithlang"
-        Me.TextBox_CoedWithlang.ReadOnly = True
-        Me.TextBox_CoedWithlang.Size = New System.Drawing.Size(174, 20)
-        Me.TextBox_CoedWithlang.TabIndex = 9
+        Me.TextBox_CodeWithLang.Location = New System.Drawing.Point(4, 195)
+        Me.TextBox_CodeWithLang.Name = "TextBox_CodeWithLang"
+        Me.TextBox_CodeWithLang.ReadOnly = True
+        Me.TextBox_CodeWithLang.Size = New System.Drawing.Size(174, 20)
+        Me.TextBox_CodeWithLang.TabIndex = 9
         '
         'Label6
         '
@@ -183,13 +183,13 @@ Partial Class Form1
         Me.Label8.TabIndex = 6
         Me.Label8.Text = "English Commentary File Number"
         '
-        'TextBox_Numer_D
+        'TextBox_Number_D
         '
-        Me.TextBox_Numer_D.Location = New System.Drawing.Point(4, 154)
-        Me.TextBox_Numer_D.Name = "TextBox_Numer_D"
-        Me.TextBox_Numer_D.ReadOnly = True
-        Me.TextBox_Numer_D.Size = New System.Drawing.Size(174, 20)
-        Me.TextBox_Numer_D.TabIndex = 5
+        Me.TextBox_Number_D.Location = New System.Drawing.Point(4, 154)
+        Me.TextBox_Number_D.Name = "TextBox_Number_D"
+        Me.TextBox_Number_D.ReadOnly = True
+        Me.TextBox_Number_D.Size = New System.Drawing.Size(174, 20)
+        Me.TextBox_Number_D.TabIndex = 5
         '
         'TextBox_Number_E
         '
@@ -708,14 +708,14 @@ Partial Class Form1
         Me.Label5.TabIndex = 9
         Me.Label5.Text = "Programed by TorlaVio"
         '
-        'TextBox_Code_v
+        'TextBox_Lang_Code
         '
-        Me.TextBox_Code_v.Location = New System.Drawing.Point(701, 608)
-        Me.TextBox_Code_v.Name = "TextBox_Code_v"
-        Me.TextBox_Code_v.ReadOnly = True
-        Me.TextBox_Code_v.Size = New System.Drawing.Size(45, 20)
-        Me.TextBox_Code_v.TabIndex = 38
-        Me.TextBox_Code_v.Visible = False
+        Me.TextBox_Lang_Code.Location = New System.Drawing.Point(701, 608)
+        Me.TextBox_Lang_Code.Name = "TextBox_Lang_Code"
+        Me.TextBox_Lang_Code.ReadOnly = True
+        Me.TextBox_Lang_Code.Size = New System.Drawing.Size(45, 20)
+        Me.TextBox_Lang_Code.TabIndex = 38
+        Me.TextBox_Lang_Code.Visible = False
         '
         'ProgressBar1
         '
@@ -732,7 +732,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(758, 698)
         Me.Controls.Add(Me.ProgressBar1)
-        Me.Controls.Add(Me.TextBox_Code_v)
+        Me.Controls.Add(Me.TextBox_Lang_Code)
         Me.Controls.Add(Me.GroupBox7)
         Me.Controls.Add(Me.ListBox_Data)
         Me.Controls.Add(Me.ListBox_Codes_D)
@@ -788,7 +788,7 @@ Partial Class Form1
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents TextBox_Numer_D As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Number_D As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_Number_E As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_Data As System.Windows.Forms.TextBox
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -804,11 +804,11 @@ Partial Class Form1
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox_CoedWithlang As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CodeWithLang As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents TextBox_Output_Path As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox_Code_v As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Lang_Code As System.Windows.Forms.TextBox
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage

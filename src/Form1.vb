@@ -12,7 +12,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' These radio buttons share one group, so only one of these blocks runs. Each fills the
         ' chosen-language list from its cfg file, whose line order defines the file numbers. It
-        ' also stores the prefix used for import naming and TextBox_CoedWithlang.
+        ' also stores the prefix used for import naming and TextBox_CodeWithLang.
         If (RadioButton_B.Checked = True) Then
             ProgressBar1.Value = 5
             R1 = New System.IO.StreamReader("Resource\Dat_2012\B.cfg")
@@ -25,7 +25,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "B_"
+            TextBox_Lang_Code.Text = "B_"
             Label7.Text = "(Brazilian) Commentary File Number"
         End If
 
@@ -41,7 +41,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "E_"
+            TextBox_Lang_Code.Text = "E_"
             Label7.Text = "(English) Commentary File Number"
         End If
 
@@ -57,7 +57,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "F_"
+            TextBox_Lang_Code.Text = "F_"
             Label7.Text = "(French) Commentary File Number"
         End If
 
@@ -73,7 +73,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "G_"
+            TextBox_Lang_Code.Text = "G_"
             Label7.Text = "(Germany) Commentary File Number"
         End If
 
@@ -89,7 +89,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "H_"
+            TextBox_Lang_Code.Text = "H_"
             Label7.Text = "(Greek) Commentary File Number"
         End If
 
@@ -105,7 +105,7 @@ Public Class Form1
             ProgressBar1.Value = 70
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "I_"
+            TextBox_Lang_Code.Text = "I_"
             Label7.Text = "(Italian) Commentary File Number"
         End If
 
@@ -124,7 +124,7 @@ Public Class Form1
 
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "J_"
+            TextBox_Lang_Code.Text = "J_"
         End If
 
         If (RadioButton_M.Checked = True) Then
@@ -140,7 +140,7 @@ Public Class Form1
 
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "M_"
+            TextBox_Lang_Code.Text = "M_"
             Label7.Text = "(Mexican) Commentary File Number"
         End If
 
@@ -158,7 +158,7 @@ Public Class Form1
 
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "Q_"
+            TextBox_Lang_Code.Text = "Q_"
             Label7.Text = "(Portugal) Commentary File Number"
         End If
 
@@ -175,7 +175,7 @@ Public Class Form1
 
 
             ProgressBar1.Value = 100
-            TextBox_Code_v.Text = "S_"
+            TextBox_Lang_Code.Text = "S_"
             Label7.Text = "(Spanish) Commentary File Number"
         End If
         R1.Close()
@@ -183,7 +183,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_Codes_E.SelectedIndexChanged
+    Private Sub ListBox_Codes_E_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_Codes_E.SelectedIndexChanged
 
         ' Data.cfg and E.cfg are read so that line N of one describes line N of the other. The
         ' shared index only works while both files keep the same order.
@@ -251,10 +251,10 @@ Public Class Form1
             ListBox_Codes_E.SelectedIndex = index
         End If
         ' The file number is the 1-based list position, so index 0 gives Unnamed_1.
-        TextBox_Numer_D.Text = "Unnamed_" & ListBox_Codes_D.SelectedIndex + 1
+        TextBox_Number_D.Text = "Unnamed_" & ListBox_Codes_D.SelectedIndex + 1
         ' The language prefix stored by Set Lang followed by the code, e.g. "E_" and then the code
         ' text.
-        TextBox_CoedWithlang.Text = TextBox_Code_v.Text & ListBox_Codes_D.Text
+        TextBox_CodeWithLang.Text = TextBox_Lang_Code.Text & ListBox_Codes_D.Text
     End Sub
 
 
@@ -298,7 +298,7 @@ Public Class Form1
                         End If
 
                         If CheckBox1.Checked = True Then
-                            FileSystem.FileCopy(filename, txt & "\" & TextBox_Code_v.Text & ListBox_Codes_D.Text & ".adx")
+                            FileSystem.FileCopy(filename, txt & "\" & TextBox_Lang_Code.Text & ListBox_Codes_D.Text & ".adx")
                         End If
 
                     End If

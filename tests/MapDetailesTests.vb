@@ -7,7 +7,7 @@ Public Class MapDetailesTests
             form.Button1.PerformClick()
             Assert.Equal(File.ReadAllLines("Resource/Dat_2012/F.cfg"), Ui.Lines(form.ListBox_Codes_D))
             Assert.Equal("(French) Commentary File Number", form.Label7.Text)
-            Assert.Equal("F_", form.TextBox_Code_v.Text)
+            Assert.Equal("F_", form.TextBox_Lang_Code.Text)
         End Using
     End Sub
 
@@ -17,18 +17,18 @@ Public Class MapDetailesTests
             form.RadioButton_F.Checked = True
             form.Button1.PerformClick()
             form.ListBox_Codes_D.SelectedIndex = 2 ' corner_01
-            Assert.Equal("Unnamed_3", form.TextBox_Numer_D.Text)
+            Assert.Equal("Unnamed_3", form.TextBox_Number_D.Text)
             Assert.Equal("corner_01", form.ListBox_Codes_E.Text)
             Assert.Equal("Unnamed_5", form.TextBox_Number_E.Text)
             Assert.Equal("Corner kick", form.TextBox_Data.Text)
-            Assert.Equal("F_corner_01", form.TextBox_CoedWithlang.Text)
+            Assert.Equal("F_corner_01", form.TextBox_CodeWithLang.Text)
 
             ' crowd_f01 has no English counterpart: the English selection stays.
             form.ListBox_Codes_D.SelectedIndex = 3
-            Assert.Equal("Unnamed_4", form.TextBox_Numer_D.Text)
+            Assert.Equal("Unnamed_4", form.TextBox_Number_D.Text)
             Assert.Equal("corner_01", form.ListBox_Codes_E.Text)
             Assert.Equal("Unnamed_5", form.TextBox_Number_E.Text)
-            Assert.Equal("F_crowd_f01", form.TextBox_CoedWithlang.Text)
+            Assert.Equal("F_crowd_f01", form.TextBox_CodeWithLang.Text)
         End Using
     End Sub
 
