@@ -211,10 +211,9 @@ Public Class Form1
         bindata = New System.IO.BinaryReader(System.IO.File.Open(filename, IO.FileMode.Open))
         bindata.BaseStream.Seek(0, System.IO.SeekOrigin.Begin)
         Dim x As Byte = CByte(bindata.Read())
-        Dim i As Integer = CInt(x)
-        Dim myChar As Char = i.ToString("X")
+        Dim myChar As Char = x.ToString("X")
 
-        TextBox_Output_Path.Text = Convert.ToChar(myChar)
+        TextBox_Output_Path.Text = myChar
 
     End Sub
 
@@ -237,17 +236,17 @@ Public Class Form1
         Loop
         R1.Close()
 
-        ' The string "0" converts to index 0, the first item (Brazilian) in both combo boxes.
-        ComboBox_Conv_From.SelectedIndex = "0"
-        ComboBox_Conv_To.SelectedIndex = "0"
+        ' Index 0 is the first item (Brazilian) in both combo boxes.
+        ComboBox_Conv_From.SelectedIndex = 0
+        ComboBox_Conv_To.SelectedIndex = 0
     End Sub
 
     Private Sub ListBox_Codes_D_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_Codes_D.SelectedIndexChanged
         ' Same prefix match as in the convert handler. When the chosen code has no English
         ' counterpart, the English selection stays where it was.
-        Dim index As String = ListBox_Codes_E.FindString(ListBox_Codes_D.Text)
+        Dim index As Integer = ListBox_Codes_E.FindString(ListBox_Codes_D.Text)
 
-        If (index <> -1) Then
+        If (index <> ListBox.NoMatches) Then
             ListBox_Codes_E.SelectedIndex = index
         End If
         ' The file number is the 1-based list position, so index 0 gives Unnamed_1.
@@ -260,7 +259,7 @@ Public Class Form1
 
     Private Sub ListBox_Codes_D_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_Codes_D.DoubleClick
 
-        If ListBox_Codes_D.Items.Count = "0" Then
+        If ListBox_Codes_D.Items.Count = 0 Then
         Else
             Dim txt As String = TextBox_Output_Path.Text
             ' Import needs an output folder. Without one the message shows and the branch below
@@ -284,7 +283,7 @@ Public Class Form1
                     ' Naming by file number: the imported file becomes Unnamed_N.adx, where N is
                     ' the 1-based position in the chosen-language list.
                     If RadioButton1.Checked = True Then
-                        FileSystem.FileCopy(filename, txt & "\Unnamed_" & "" & ListBox_Codes_D.SelectedIndex + 1 & ".adx")
+                        FileSystem.FileCopy(filename, txt & "\Unnamed_" & ListBox_Codes_D.SelectedIndex + 1 & ".adx")
 
                     End If
 
@@ -357,9 +356,8 @@ Public Class Form1
         Else
 
             ' Indices follow the combo item order B, E, F, G, H, I, M, Q, S, so adding or
-            ' reordering items means updating these branches to match. The string literals are
-            ' converted to integers for the comparison.
-            If (ComboBox_Conv_From.SelectedIndex = "0") Then
+            ' reordering items means updating these branches to match.
+            If (ComboBox_Conv_From.SelectedIndex = 0) Then
 
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\B.cfg")
@@ -370,7 +368,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "1") Then
+            If (ComboBox_Conv_From.SelectedIndex = 1) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\E.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -380,7 +378,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "2") Then
+            If (ComboBox_Conv_From.SelectedIndex = 2) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\F.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -390,7 +388,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "3") Then
+            If (ComboBox_Conv_From.SelectedIndex = 3) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\G.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -400,7 +398,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "4") Then
+            If (ComboBox_Conv_From.SelectedIndex = 4) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\H.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -410,7 +408,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "5") Then
+            If (ComboBox_Conv_From.SelectedIndex = 5) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\I.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -420,7 +418,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "6") Then
+            If (ComboBox_Conv_From.SelectedIndex = 6) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\M.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -430,7 +428,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "7") Then
+            If (ComboBox_Conv_From.SelectedIndex = 7) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\Q.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -440,7 +438,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_From.SelectedIndex = "8") Then
+            If (ComboBox_Conv_From.SelectedIndex = 8) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2011\S.cfg")
                 ListBox_ConvertP11toP12_Pes2011.Items.Clear()
@@ -451,7 +449,7 @@ Public Class Form1
             R1.Close()
 
             ' The target list uses the same index order, read from Dat_2012.
-            If (ComboBox_Conv_To.SelectedIndex = "0") Then
+            If (ComboBox_Conv_To.SelectedIndex = 0) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\B.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -460,7 +458,7 @@ Public Class Form1
                 Loop
             End If
 
-            If (ComboBox_Conv_To.SelectedIndex = "1") Then
+            If (ComboBox_Conv_To.SelectedIndex = 1) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\E.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -469,7 +467,7 @@ Public Class Form1
                 Loop
             End If
 
-            If (ComboBox_Conv_To.SelectedIndex = "2") Then
+            If (ComboBox_Conv_To.SelectedIndex = 2) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\F.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -478,7 +476,7 @@ Public Class Form1
                 Loop
             End If
 
-            If (ComboBox_Conv_To.SelectedIndex = "3") Then
+            If (ComboBox_Conv_To.SelectedIndex = 3) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\G.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -488,7 +486,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_To.SelectedIndex = "4") Then
+            If (ComboBox_Conv_To.SelectedIndex = 4) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\H.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -498,7 +496,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_To.SelectedIndex = "5") Then
+            If (ComboBox_Conv_To.SelectedIndex = 5) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\I.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -508,7 +506,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_To.SelectedIndex = "6") Then
+            If (ComboBox_Conv_To.SelectedIndex = 6) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\M.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -518,7 +516,7 @@ Public Class Form1
             End If
 
 
-            If (ComboBox_Conv_To.SelectedIndex = "7") Then
+            If (ComboBox_Conv_To.SelectedIndex = 7) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\Q.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -527,7 +525,7 @@ Public Class Form1
                 Loop
             End If
 
-            If (ComboBox_Conv_To.SelectedIndex = "8") Then
+            If (ComboBox_Conv_To.SelectedIndex = 8) Then
 
                 R1 = New System.IO.StreamReader("Resource\Dat_2012\S.cfg")
                 ListBox_ConvertP11toP12_Pes2012.Items.Clear()
@@ -610,26 +608,23 @@ Public Class Form1
     ''' </summary>
     Private Sub ListBox_ConvertP11toP12_Pes2011_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_ConvertP11toP12_Pes2011.SelectedIndexChanged
         ' FindString is a case-insensitive prefix match. It returns the first item that starts
-        ' with this text, or -1 when none does. The Integer result is held as a String and
-        ' compared numerically below.
-        Dim index As String = ListBox_ConvertP11toP12_Pes2012.FindString(ListBox_ConvertP11toP12_Pes2011.Text)
+        ' with this text, or ListBox.NoMatches when none does.
+        Dim index As Integer = ListBox_ConvertP11toP12_Pes2012.FindString(ListBox_ConvertP11toP12_Pes2011.Text)
         Dim Pes2011folder As String = TextBox_Conv_Inputfolder.Text
         Dim Pes2012folder As String = TextBox_Conv_Outputfolder.Text
 
-        If (index <> -1) Then
+        If (index <> ListBox.NoMatches) Then
             ListBox_ConvertP11toP12_Pes2012.SelectedIndex = index
             Dim Pes2011commentary As String = "Unnamed_" & ListBox_ConvertP11toP12_Pes2011.SelectedIndex + 1 & ".adx"
             Dim Pes2012commentary As String = "Unnamed_" & ListBox_ConvertP11toP12_Pes2012.SelectedIndex + 1 & ".adx"
-            ' File.Exists returns a Boolean, which is stored as the text "True" or "False" and
-            ' turned back into a Boolean by CBool below.
-            Dim DoesFileExist As String = System.IO.File.Exists(Pes2011folder & "\" & Pes2011commentary)
+            Dim DoesFileExist As Boolean = System.IO.File.Exists(Pes2011folder & "\" & Pes2011commentary)
 
-            If (CBool(DoesFileExist)) Then
+            If (DoesFileExist) Then
                 FileSystem.FileCopy(Pes2011folder & "\" & Pes2011commentary, Pes2012folder & "\" & Pes2012commentary)
 
             End If
             ' Logged by the 2011 file number, since the source file is the one that was absent.
-            If Not (CBool(DoesFileExist)) Then
+            If Not (DoesFileExist) Then
                 MyFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\CommentaryLog.txt"
                 MyTXTWriter = My.Computer.FileSystem.OpenTextFileWriter(MyFileName, True)
                 MyNewLine = "Unnamed_" & ListBox_ConvertP11toP12_Pes2011.SelectedIndex + 1 & " Didn`t Found In Input Folder"
@@ -640,7 +635,7 @@ Public Class Form1
 
         ' No 2012 code starts with this 2011 code, so nothing is copied and only a log line is
         ' written.
-        If (index = -1) Then
+        If (index = ListBox.NoMatches) Then
 
 
             MyFileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\CommentaryLog.txt"
